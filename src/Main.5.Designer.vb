@@ -1,0 +1,55 @@
+Partial Class Main
+    Inherits MaterialSkin.Controls.MaterialForm
+
+    Friend WithEvents SCBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents VolPBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents VolMBtn As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton4 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton5 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents Label31 As Label
+    Friend WithEvents MaterialCard8 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents Card9 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents FileBat As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
+    Friend WithEvents BatScript As TextBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Card10 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents ScriptSimu As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents SysSimu As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents SoftSimu As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents BtnSimu As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents TouchSimu As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents ReFS As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents NewScript As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents SAR As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents AutoDelay As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents MaterialButton14 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents BatStaStart As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents Label36 As Label
+    Friend WithEvents MaterialCard9 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents batSta As MaterialSkin.Controls.MaterialMultiLineTextBox
+    Friend WithEvents timeSta As MaterialSkin.Controls.MaterialMultiLineTextBox
+    Friend WithEvents TimerBat As Timer
+    Friend WithEvents SampleBat As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents MaterialDivider1 As MaterialSkin.Controls.MaterialDivider
+    Friend WithEvents SetACCharge As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents SetUSBCharge As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents Label37 As Label
+    Friend WithEvents AllowDg As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents RePathOnPhone As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents SavaPath As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents Label38 As Label
+    Friend WithEvents DSPI As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents SaveDefPage As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialComboBox1 As MaterialSkin.Controls.MaterialComboBox
+    Friend WithEvents MaterialCard10 As MaterialSkin.Controls.MaterialCard
+    Friend WithEvents Label39 As Label
+    Friend WithEvents ClearOutput As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents ClearInput As MaterialSkin.Controls.MaterialSwitch
+    Friend WithEvents commandText As MaterialSkin.Controls.MaterialTextBox2
+    Friend WithEvents resultArea As TextBox
+    Friend WithEvents MaterialButton7 As MaterialSkin.Controls.MaterialButton
+    Friend WithEvents MaterialButton6 As MaterialSkin.Controls.MaterialButton
+End Class
