@@ -275,7 +275,7 @@ Partial Public Class Main
             ' The blank item does nothing, so the list can be reset without writing a setting.
             Case " " '不显示，不理
             Case "0", "5dp", "10dp", "15dp", "20dp", "30dp"
-                runCmd.SC("adb shell settings put secure sysui_rounded_content_padding 0")
+                runCmd.SC("adb shell settings put secure sysui_rounded_content_padding " & Val(IconMargin.SelectedItem.ToString))
                 runCmd.SnackBar(Me, "完成", 3000)
             ' Deleting the key restores the system default padding.
             Case "默认"
@@ -327,26 +327,26 @@ Partial Public Class Main
     Private Sub HideNav_Click(sender As Object, e As EventArgs) Handles HideNav.Click
         ' An empty package box applies the rule to every app with "*". A single policy_control
         ' value means each of these buttons replaces the previous immersive rule.
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             runCmd.SC("adb shell settings put global policy_control immersive.navigation=*")
         Else
-            runCmd.SC("adb shell settings put global policy_control immersive.navigation=" & pkg.Text)
+            runCmd.SC("adb shell settings put global policy_control immersive.navigation=" & ExPkg.Text)
         End If
         runCmd.SnackBar(Me, "沉浸导航栏", 3000)
     End Sub
     Private Sub HideSta_Click(sender As Object, e As EventArgs) Handles HideSta.Click
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             runCmd.SC("adb shell settings put global policy_control immersive.status=*")
         Else
-            runCmd.SC("adb shell settings put global policy_control immersive.status=" & pkg.Text)
+            runCmd.SC("adb shell settings put global policy_control immersive.status=" & ExPkg.Text)
         End If
         runCmd.SnackBar(Me, "沉浸状态栏", 3000)
     End Sub
     Private Sub HideBoth_Click(sender As Object, e As EventArgs) Handles HideBoth.Click
-        If pkg.Text = "" Then
+        If ExPkg.Text = "" Then
             runCmd.SC("adb shell settings put global policy_control immersive.full=*")
         Else
-            runCmd.SC("adb shell settings put global policy_control immersive.full=" & pkg.Text)
+            runCmd.SC("adb shell settings put global policy_control immersive.full=" & ExPkg.Text)
         End If
         runCmd.SnackBar(Me, "全部沉浸", 3000)
     End Sub
