@@ -106,7 +106,7 @@ Partial Public Class Main
             ' "Cancel" is returned by the second button, which is labelled to open the folder, so
             ' this opens ApkExt rather than dismissing the dialog.
             If runCmd.Msgbox2(Me, "完成", "已保存 " & pkg.Text & ".apk 到ApkExt目录下。", "确定", True, "打开目录") = "Cancel" Then
-                Process.Start(absPath)
+                runCmd.JumpWeb(absPath)
             End If
         End If
     End Sub

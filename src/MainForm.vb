@@ -242,8 +242,8 @@ Partial Public Class Main
         ' gets executed.
         Dim filepath As String = Application.StartupPath + "\Script\" + FileBat.FileName
         File.WriteAllText(filepath, BatScript.Text)
-        ' Process.Start opens the file through its Windows file association.
-        Process.Start(filepath)
+        ' The file is opened through its file association.
+        runCmd.JumpWeb(filepath)
         runCmd.SnackBar(Me, "已启动", 3000)
     End Sub
 

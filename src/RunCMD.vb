@@ -41,8 +41,16 @@ Module RunCMD
         End Using
     End Function
 
+    ''' <summary>
+    ''' Opens a page, folder or file with the system's program for it. Mono can't hand one to the
+    ''' desktop by itself, so there it goes to xdg-open, with the path's backslashes turned round.
+    ''' </summary>
     Public Sub JumpWeb(url As String)
-        Process.Start(url)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & url.Replace("\", "/") & """")
+        Else
+            Process.Start(url)
+        End If
     End Sub
 
     ''' <summary>

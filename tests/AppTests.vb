@@ -27,8 +27,8 @@ Public Class AppTests
     <Fact>
     Sub Job07_AppActionsAreSentAndLogged()
         OpenAppsWith(Coolapk)
-        Click(Main.EnablePkg)
         Click(Main.BanPkg, "确定")
+        Click(Main.EnablePkg)
         Click(Main.WipeApk, "确定")
         Click(Main.OpenApk)
         Assert.Contains(Coolapk & "/", Adb("adb shell dumpsys window | findstr mCurrentFocus"))

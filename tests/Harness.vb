@@ -35,7 +35,7 @@ Public MustInherit Class ProgramTest
         Settings.StartPageIndex = 8
     End Sub
 
-    Protected ReadOnly Property Settings As 搞机工具箱.My.MySettings
+    Friend ReadOnly Property Settings As 搞机工具箱.My.MySettings
         Get
             Return 搞机工具箱.My.MySettings.Default
         End Get
@@ -108,6 +108,11 @@ Public MustInherit Class ProgramTest
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text = choice)
                 If b Is Nothing Then b = buttons.First()
                 b.PerformClick()
+            ElseIf f.Modal AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" AndAlso Answers.Count > 0 Then
+                ' A file dialog: the file's path typed as its name, then Open.
+                Dialogs.Add(f.Text)
+                All(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Answers.Dequeue()
+                All(f).OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             ElseIf f.Modal AndAlso f.Visible Then
                 Dialogs.Add(f.Text)
                 f.DialogResult = DialogResult.OK

@@ -42,7 +42,8 @@ Public Class HomeTests
 
     <Fact>
     Sub Job02_SocWithoutHardwareLineIsNA()
-        File.WriteAllText(Path.Combine(State, "cpuinfo"), "processor" & vbTab & ": 0" & vbLf)
+        Adb("adb shell cat /proc/uptime")
+        File.WriteAllText(Path.Combine(State, "files", "proc", "cpuinfo"), "processor" & vbTab & ": 0" & vbLf)
         StartHome()
         Assert.Equal("平台：N/A", Main.socLabel.Text)
     End Sub

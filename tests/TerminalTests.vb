@@ -30,8 +30,8 @@ Public Class TerminalTests
 
     <Fact>
     Sub Job33_FastbootMode()
-        Adb("adb reboot bootloader")
         Start()
+        Adb("adb reboot bootloader")
         SelectTab(7)
         WaitFor(Function() Main.resultArea.Text.Contains("fastboot"))
         Assert.StartsWith("当前模式：FASTBOOT", Main.resultArea.Text)
@@ -44,8 +44,8 @@ Public Class TerminalTests
         WaitFor(Function() Main.resultArea.Text.Contains(vbTab & "device"))
         Dim before = Commands().Length
         Enter("adb shell")
-        Enter("ls /sdcard")
         Enter("adb shell pm uninstall -k --user 0 com.android.chrome", "取消操作")
+        Enter("ls /sdcard")
         Assert.Equal(before, Commands().Length)
         Assert.Contains(Dialogs, Function(d) d.Contains("shell后的命令为空！"))
         Assert.Contains("错误", Dialogs)
