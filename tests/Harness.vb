@@ -29,7 +29,13 @@ Public MustInherit Class ProgramTest
             Directory.CreateDirectory(Path.Combine(Application.StartupPath, folder))
         Next
         File.Delete("log.txt")
-        Settings.Reset()
+        ' The settings start as on a first run: no saved file.
+        For Each company In Directory.GetDirectories(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData))
+            For Each saved In Directory.GetDirectories(company, "xunit.console.exe_*")
+                Directory.Delete(saved, True)
+            Next
+        Next
+        Settings.Reload()
         Settings.miSafeDebug = True
         Settings.assHelp = True
         Settings.StartPageIndex = 8

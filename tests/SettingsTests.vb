@@ -7,10 +7,11 @@ Public Class SettingsTests
     <Fact>
     Sub Job34_SettingsShownAndSaved()
         Settings.clearO = True
-        Settings.pushFilePath = "/sdcard/Old/"
+        Settings.Save()
+        Settings.Reload()
         Start()
         Assert.True(Main.ClearOutput.Checked)
-        Assert.Equal("/sdcard/Old/", Main.RePathOnPhone.Text)
+        Assert.Equal("/sdcard/", Main.RePathOnPhone.Text)
         Main.AllowDg.Checked = True
         Main.ClearInput.Checked = True
         Main.PushToPc.Checked = True
@@ -19,6 +20,7 @@ Public Class SettingsTests
         Click(Main.SavaPath)
         Main.DSPI.SelectedItem = "电池管理"
         Click(Main.SaveDefPage)
+        Settings.Reload()
         Assert.True(Settings.allowDowngrade AndAlso Settings.clearI AndAlso Settings.PushToPc AndAlso Settings.PushToPcDel)
         Assert.Equal("/sdcard/New/", Settings.pushFilePath)
         Assert.Equal(4, Settings.StartPageIndex)
