@@ -14,9 +14,9 @@ Public Class StartTests
     ''' Waits for the dialog's window and presses a key in it.
     ''' </summary>
     Private Sub Answer(title As String, key As String)
-        Dim search = Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --name ^" & title & "$") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim search = Process.Start(New ProcessStartInfo("timeout", "30 xdotool search --sync --onlyvisible --name ^" & title & "$") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim window As String = search.StandardOutput.ReadLine()
-        Assert.True(search.WaitForExit(30000))
+        Assert.NotNull(window)
         Process.Start("xdotool", "windowfocus --sync " & window & " key " & key).WaitForExit()
     End Sub
 
