@@ -41,7 +41,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             ' device list is shown without its header line, and the program ends.
             If RunCMD.SC("adb shell getprop ro.product.brand") = "" Then
                 LongMsgBox.LoadData.Text = "工具不支持多设备连接！请断开不需要的设备后重新连接！" + vbCrLf + Replace(RunCMD.SC("adb devices"), "List of devices attached", "")
-                LongMsgBox.Show()
+                LongMsgBox.ShowDialog()
                 End
             End If
 

@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-Imports MaterialSkin.Controls
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -154,6 +150,7 @@ Public MustInherit Class ProgramTest
             f.Close()
             f.Dispose()
         Next
+        Pump(100)
         Answerer.Dispose()
     End Sub
 End Class

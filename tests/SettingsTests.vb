@@ -30,6 +30,26 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub Job34_DeletingNeedsThePullFirst()
+        Start()
+        SelectTab(8)
+        Assert.False(Main.PushToPcDel.Enabled)
+        Main.PushToPc.Checked = True
+        Assert.True(Main.PushToPcDel.Enabled)
+    End Sub
+
+    <Fact>
+    Sub Job34_UnsavedSwitchesKeptOnExit()
+        Start()
+        SelectTab(8)
+        Main.PushToPc.Checked = True
+        ' The application framework raises Shutdown this way when the main window closes.
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(搞机工具箱.My.MyProject.Application, Nothing)
+        Settings.Reload()
+        Assert.True(Settings.PushToPc)
+    End Sub
+
+    <Fact>
     Sub Job35_ThemeCyclesAndIsSaved()
         Start()
         Dim seen As New List(Of Color)

@@ -20,6 +20,20 @@ Public Class StartTests
         Process.Start("xdotool", "windowfocus --sync " & window & " key " & key).WaitForExit()
     End Sub
 
+    ''' <summary>
+    ''' Waits until the names of the visible windows, which Mono gives a text box too, hold every text.
+    ''' </summary>
+    Private Function Shows(ParamArray texts() As String) As Boolean
+        Dim until As Date = Now.AddSeconds(30)
+        Do While Now < until
+            Dim names = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name . getwindowname %@") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim shown As String = names.StandardOutput.ReadToEnd()
+            names.WaitForExit()
+            If texts.All(Function(t) shown.Contains(t)) Then Return True
+        Loop
+        Return False
+    End Function
+
     <Fact>
     Sub Job01_MissingAdbFilesEndTheProgram()
         Dim folder = Path.Combine(State, "program")
@@ -45,7 +59,9 @@ Public Class StartTests
     Sub Job01_SeveralDevicesEndTheProgram()
         File.WriteAllText(Path.Combine(State, "devices"), "8a3c1f2e" & vbLf & "emulator-5554" & vbLf)
         Dim program = Run(Application.StartupPath)
-        Assert.True(program.WaitForExit(30000))
+        Assert.True(Shows("信息" & vbLf, "8a3c1f2e", "emulator-5554"))
+        Assert.False(program.HasExited)
+        program.Kill()
         Assert.DoesNotContain(Commands(), Function(c) c.Contains("ro.product.model"))
     End Sub
 End Class
