@@ -115,10 +115,14 @@ Partial Public Class Main
         ' The output is split at "signatures=" and only the text before it is used.
         Dim aa = Split(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "version" & Chr(34)), "signatures=")
         ' The first three characters are dropped before splitting. The indexing below expects at
-        ' least four space-separated fields and two lines, and fewer throws
-        ' IndexOutOfRangeException.
+        ' least four space-separated fields and two lines; fewer (no such package) is reported.
         Dim bb = Split(Mid(aa(0), 4), " ")
         Dim bigcc = Split(Mid(aa(0), 4), vbCrLf)
+        If UBound(bb) < 3 OrElse UBound(bigcc) < 1 Then
+            LongMsgBox.Close()
+            runCmd.Msgbox2(Me, "ERROR", pkg.Text & " 不存在！", "确定", False, "取消")
+            Exit Sub
+        End If
         Dim cc = Replace(Replace(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "primaryCpuAbi" & Chr(34)), " ", ""), vbCrLf, "")
         ' cc is appended to bb(3) with no line break between them.
         Dim bigBox = Replace(bigcc(1), " ", "") & vbCrLf & bb(1) & vbCrLf & bb(2) & vbCrLf & bb(3) & cc
@@ -217,9 +221,12 @@ Partial Public Class Main
     End Sub
     Private Sub MaterialButton4_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
         ' A DPI value is sent as is. Any other type is converted by GetDensDPI using the
-        ' resolution from GetReso.
+        ' resolution from GetReso, and text that is no number is refused.
         If DensType.SelectedItem.ToString = "DPI" Then
             runCmd.SC("adb shell wm density " & DensNum.Text)
+        ElseIf Not IsNumeric(DensNum.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
         Else
             runCmd.SC("adb shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
         End If

@@ -88,15 +88,19 @@ Partial Public Class Main
     End Sub
 
     Private Sub ChangeBatVol_Click(sender As Object, e As EventArgs) Handles ChangeBatVol.Click
-        ' CDbl throws on non-numeric text, so the confirmation only appears for a number.
+        ' Text that is no number is refused, so the confirmation only appears for a number.
+        If Not IsNumeric(BatVol.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         Dim Temper As Double = CDbl(BatVol.Text)
         If runCmd.Msgbox2(Me, "二次确认", "修改电池温度为 " & Temper & "℃ ?", "确定", True, "取消") = "OK" Then
             ' Values below absolute zero are refused, and nothing is sent.
             If Temper < -273.15 Then
                 runCmd.Msgbox2(Me, "?????", "开尔文的棺材板压不住了！", "确定", False, "取消")
             Else
-                ' The value is sent in tenths of a degree: 36.5 ℃ becomes 365.
-                runCmd.SC("adb shell dumpsys battery set temp " & Temper * 10)
+                ' The value is sent in whole tenths of a degree: 36.5 ℃ becomes 365.
+                runCmd.SC("adb shell dumpsys battery set temp " & CInt(Temper * 10))
                 runCmd.SnackBar(Me, "已修改温度为 " & Temper & "℃", 3000)
             End If
         End If
@@ -153,6 +157,11 @@ Partial Public Class Main
     End Sub
 
     Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
+        ' Text that is no number is refused before the confirmation.
+        If Not IsNumeric(LockScrDura.Text) Then
+            runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
+            Exit Sub
+        End If
         If runCmd.Msgbox2(Me, "二次确认", "修改自动锁屏时间为 " & LockScrDura.Text & "s ?", "确定", True, "取消") = "OK" Then
             ' The setting is in milliseconds: 30 s becomes 30000.
             runCmd.SC("adb shell settings put system screen_off_timeout " & CDbl(LockScrDura.Text) * 1000)
@@ -308,8 +317,13 @@ Partial Public Class Main
             batSta.Enabled = False
             Dim Str As String
             ' Expects a line like "level: 85". Element 1 after splitting on ":" is the number, and
-            ' CInt accepts the surrounding spaces.
+            ' CInt accepts the surrounding spaces. Without that line the device is gone: no sampling.
             Arr = Split(SC("adb shell dumpsys battery | findstr level"), ":")
+            If UBound(Arr) < 1 Then
+                TimerBat.Enabled = False
+                runCmd.Msgbox2(Me, "ERROR", "设备已断开！", "确定", False, "取消")
+                Exit Sub
+            End If
             Str = CInt(Arr(1))
             batSta.SelectedText = Str
             timeSta.SelectedText = "00:00:00"
@@ -539,6 +553,12 @@ Partial Public Class Main
         t = New TimeSpan(10000000L * time)
         time_str = t.Hours.ToString("00") & ":" & t.Minutes.ToString("00") & ":" & t.Seconds.ToString("00")
         Arr = Split(SC("adb shell dumpsys battery | findstr level"), ":")
+        ' Without a level line the device is gone: sampling stops and the readings so far stay.
+        If UBound(Arr) < 1 Then
+            TimerBat.Enabled = False
+            runCmd.Msgbox2(Me, "ERROR", "设备已断开！", "确定", False, "取消")
+            Exit Sub
+        End If
         str1 = CInt(Arr(1))
         batSta.SelectedText = (vbCrLf & str1)
         timeSta.SelectedText = (vbCrLf & time_str)
@@ -552,8 +572,8 @@ Partial Public Class Main
     Private Sub FileBat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FileBat.SelectedIndexChanged
         Dim filepath As String
         filepath = Application.StartupPath & "\Script" & "\" & FileBat.FileName
-        ' If the file cannot be read, the error is ignored and the editor and buttons keep their
-        ' previous state.
+        ' If the file cannot be read, the editor keeps its text, but it can no longer be saved,
+        ' so the previous script's text is not written over the chosen file.
         Try
             BatScript.Text = File.ReadAllText(filepath)
             BatScript.Enabled = True
@@ -568,6 +588,7 @@ Partial Public Class Main
             BatScript.ScrollToCaret()
             BatScript.Focus()
         Catch
+            SAR.Enabled = False
         End Try
     End Sub
 

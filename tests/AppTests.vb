@@ -90,6 +90,9 @@ Public Class AppTests
         Assert.Contains("versionName=", info)
         Assert.Contains("versionCode=", info)
         Assert.Contains("primaryCpuAbi=arm64-v8a", info)
+        Main.pkg.Text = "com.not.installed"
+        Click(Main.InfoApk)
+        Assert.Contains(Dialogs, Function(d) d = "ERROR|com.not.installed 不存在！")
     End Sub
 
     <Fact>

@@ -61,12 +61,15 @@ Public Class BatteryTests
     End Sub
 
     <Fact>
-    Sub Job24_TemperatureBelowAbsoluteZeroIsRefused()
+    Sub Job24_TemperatureBelowAbsoluteZeroOrNoNumberIsRefused()
         Start()
         SelectTab(4)
         Main.BatVol.Text = "-300"
         Click(Main.ChangeBatVol, "确定")
         Assert.Contains(Dialogs, Function(d) d.StartsWith("?????"))
+        Main.BatVol.Text = "abc"
+        Click(Main.ChangeBatVol, "确定")
+        Assert.Contains("ERROR|请输入数字！", Dialogs)
         Assert.DoesNotContain(Commands(), Function(c) c.Contains("set temp"))
     End Sub
 
@@ -87,5 +90,21 @@ Public Class BatteryTests
         Click(Main.BatStaStart)
         Assert.True(Main.TimerBat.Enabled)
         Assert.Equal("00:00:00", Main.timeSta.Text)
+    End Sub
+
+    <Fact>
+    Sub Job25_LostPhoneStopsSamplingAndKeepsReadings()
+        Start()
+        SelectTab(4)
+        Main.SampleBat.SelectedItem = "1s"
+        Click(Main.BatStaStart)
+        WaitFor(Function() Main.timeSta.Text.Contains("00:00:01"))
+        ' Off the battery tab, whose reader ends the program when the phone is lost.
+        SelectTab(8)
+        Pump(3000)
+        File.WriteAllText(Path.Combine(State, "devices"), "")
+        WaitFor(Function() Dialogs.Contains("ERROR|设备已断开！"))
+        Assert.False(Main.TimerBat.Enabled)
+        Assert.Equal("85", Main.batSta.Lines(0))
     End Sub
 End Class

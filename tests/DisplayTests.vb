@@ -24,6 +24,9 @@ Public Class DisplayTests
         Click(Main.ChangeDens)
         Assert.Contains("Override density: 320", Adb("adb shell wm density"))
         WaitFor(Function() Main.DensNow.Text.StartsWith("显示密度(DPI)：320"))
+        Main.DensNum.Text = ""
+        Click(Main.ChangeDens)
+        Assert.Contains("ERROR|请输入数字！", Dialogs)
         Main.DensType.SelectedItem = "DPI"
         Main.DensNum.Text = "400"
         Click(Main.ChangeDens)

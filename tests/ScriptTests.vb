@@ -45,7 +45,7 @@ Public Class ScriptTests
     End Sub
 
     <Fact>
-    Sub Job30_ExistingNameIsRefused()
+    Sub Job30_ExistingOrPathNameIsRefused()
         File.WriteAllText(Path.Combine(Folder, "taken.bat"), "keep")
         Start()
         SelectTab(6)
@@ -54,6 +54,9 @@ Public Class ScriptTests
         editor.TextBox1.Text = "taken"
         Click(editor.CreateNew)
         Assert.Equal("keep", File.ReadAllText(Path.Combine(Folder, "taken.bat")))
+        editor.TextBox1.Text = "..\outside"
+        Click(editor.CreateNew)
+        Assert.False(File.Exists(Path.Combine(Application.StartupPath, "outside.bat")))
         Assert.True(editor.Visible)
         Assert.Empty(Dialogs)
     End Sub

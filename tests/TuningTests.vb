@@ -52,5 +52,9 @@ Public Class TuningTests
         Click(Main.AutoLockScreen, "确定")
         Assert.Equal("60000", Setting("system", "screen_off_timeout"))
         Assert.Equal("当前锁屏时间：60 s", Main.LockDuraNow.Text)
+        Main.LockScrDura.Text = ""
+        Click(Main.AutoLockScreen, "确定")
+        Assert.Contains("ERROR|请输入数字！", Dialogs)
+        Assert.Equal("60000", Setting("system", "screen_off_timeout"))
     End Sub
 End Class
