@@ -12,7 +12,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         ' All three ADB files must exist in the current directory. Otherwise the program stops
         ' right after the message.
         If Dir("AdbWinApi.dll") = "" Or Dir("adb.exe") = "" Or Dir("AdbWinUsbApi.dll") = "" Then
-            RunCMD.Msgbox2(Me, "ERROR", "ADB组件缺失！请解压后再运行，保证目录下的所有文件完整！", "退出软件", False, "取消")
+            runCmd.Msgbox2(Me, "ERROR", "ADB组件缺失！请解压后再运行，保证目录下的所有文件完整！", "退出软件", False, "取消")
             End
         End If
         TabPage1.BackColor = Color.WhiteSmoke
@@ -28,9 +28,9 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Me.Height = 580
         Me.Width = 960
         ' Both answers end the program. The tutorial page is opened first only on OK.
-        If RunCMD.CurrentMode = "nodevices" Then
-            If RunCMD.Msgbox2(Me, "ERROR", "未检测到设备！是否观看连接教程？", "去看教程", True, "退出软件") = "OK" Then
-                RunCMD.JumpWeb("https://www.bilibili.com/read/cv10000001")
+        If runCmd.CurrentMode = "nodevices" Then
+            If runCmd.Msgbox2(Me, "ERROR", "未检测到设备！是否观看连接教程？", "去看教程", True, "退出软件") = "OK" Then
+                runCmd.JumpWeb("https://www.bilibili.com/read/cv10000001")
                 End
             Else
                 End
@@ -39,8 +39,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Else
             ' An empty brand reply is taken to mean that more than one device is attached. The adb
             ' device list is shown without its header line, and the program ends.
-            If RunCMD.SC("adb shell getprop ro.product.brand") = "" Then
-                LongMsgBox.LoadData.Text = "工具不支持多设备连接！请断开不需要的设备后重新连接！" + vbCrLf + Replace(RunCMD.SC("adb devices"), "List of devices attached", "")
+            If runCmd.SC("adb shell getprop ro.product.brand") = "" Then
+                LongMsgBox.LoadData.Text = "工具不支持多设备连接！请断开不需要的设备后重新连接！" + vbCrLf + Replace(runCmd.SC("adb devices"), "List of devices attached", "")
                 LongMsgBox.ShowDialog()
                 End
             End If
@@ -125,8 +125,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             Case 3
                 Try
                     ' A reply that does not convert to a number skips the warning silently.
-                    If Int(RunCMD.SC("adb shell getprop ro.build.version.release")) > 10 Then
-                        RunCMD.Msgbox2(Me, "警告", "检测到你的系统大于Android 10，部分功能无效属正常现象，无需反馈！", "确定", False, "取消")
+                    If Int(runCmd.SC("adb shell getprop ro.build.version.release")) > 10 Then
+                        runCmd.Msgbox2(Me, "警告", "检测到你的系统大于Android 10，部分功能无效属正常现象，无需反馈！", "确定", False, "取消")
                     End If
                 Catch
                 End Try
@@ -147,8 +147,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
                 ' The tutorial opens only on the first visit. The flag is saved at once so it does
                 ' not reappear.
                 If My.Settings.assHelp = False Then
-                    RunCMD.Msgbox2(Me, "提示", "初次使用请观看视频教程", "确定", False, "取消")
-                    RunCMD.JumpWeb("https://www.bilibili.com/video/BV1Ab4y1X7Zz/")
+                    runCmd.Msgbox2(Me, "提示", "初次使用请观看视频教程", "确定", False, "取消")
+                    runCmd.JumpWeb("https://www.bilibili.com/video/BV1Ab4y1X7Zz/")
                     My.Settings.assHelp = True
                     My.Settings.Save()
                 End If
@@ -181,36 +181,36 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         End Select
     End Sub
     Public Sub SetADBPara()
-        If RunCMD.CurrentMode = "adb" Then
+        If runCmd.CurrentMode = "adb" Then
             resultArea.SelectedText = "当前模式：ADB" + vbCrLf
-            resultArea.SelectedText = RunCMD.SC("adb devices")
+            resultArea.SelectedText = runCmd.SC("adb devices")
 
         Else
             resultArea.SelectedText = "当前模式：FASTBOOT" + vbCrLf
-            resultArea.SelectedText = RunCMD.SC("fastboot devices")
+            resultArea.SelectedText = runCmd.SC("fastboot devices")
         End If
 
     End Sub
     Public Sub GetFontInfo()
         Dim nf As Double
         Try
-            nf = RunCMD.SC("adb shell settings get system font_scale")
+            nf = runCmd.SC("adb shell settings get system font_scale")
             ' The slider moves in 0.04 steps, so a font scale of 1.0 sets it to 25. A non-numeric
             ' reply such as "null" for an unset key throws and reaches the Catch.
             SysFontSlider.Value = nf / 0.04
             FontInfo.Text = "当前倍数：" & nf & "x"
             FontSetInfo.Text = "设定倍数：" & nf & "x"
             ' screen_off_timeout is in milliseconds: 30000 becomes 30 s.
-            LockDuraNow.Text = "当前锁屏时间：" & (Replace(RunCMD.SC("adb shell settings get system screen_off_timeout"), vbCrLf, "") / 1000) & " s"
+            LockDuraNow.Text = "当前锁屏时间：" & (Replace(runCmd.SC("adb shell settings get system screen_off_timeout"), vbCrLf, "") / 1000) & " s"
         Catch
-            RunCMD.Msgbox2(Me, "ERROR", "无法获取字体大小！", "确定", False, "取消")
+            runCmd.Msgbox2(Me, "ERROR", "无法获取字体大小！", "确定", False, "取消")
         End Try
     End Sub
     Public Sub GetAniSpeed()
         Try
-            Dim x As Double = Replace(RunCMD.SC("adb shell settings get global window_animation_scale"), vbCrLf, "")
-            Dim y As Double = Replace(RunCMD.SC("adb shell settings get global transition_animation_scale"), vbCrLf, "")
-            Dim z As Double = Replace(RunCMD.SC("adb shell settings get global animator_duration_scale"), vbCrLf, "")
+            Dim x As Double = Replace(runCmd.SC("adb shell settings get global window_animation_scale"), vbCrLf, "")
+            Dim y As Double = Replace(runCmd.SC("adb shell settings get global transition_animation_scale"), vbCrLf, "")
+            Dim z As Double = Replace(runCmd.SC("adb shell settings get global animator_duration_scale"), vbCrLf, "")
             AniSpeedW.Text = "窗口：" & x & "x"
             AniSpeedD.Text = "过渡：" & y & "x"
             AniSpeedP.Text = "程序：" & z & "x"
@@ -229,8 +229,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Dim n As Integer = 0
         Do
             Threading.Thread.Sleep(1000)
-            pkg2.Text = RunCMD.GetPkg(True)
-            act.Text = RunCMD.GetPkg(False)
+            pkg2.Text = runCmd.GetPkg(True)
+            act.Text = runCmd.GetPkg(False)
             If AutoFillPkg.Checked = True Then
                 pkg.Text = pkg2.Text
             End If
@@ -244,7 +244,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     Public Sub GetBatInfo()
         Dim n As Integer = 0
         Do
-            BatReadInfo.Text = RunCMD.SC("adb shell dumpsys battery")
+            BatReadInfo.Text = runCmd.SC("adb shell dumpsys battery")
             n = 0
             If MaterialTabControl1.SelectedIndex <> 4 Then
                 Exit Do
@@ -261,8 +261,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             Try
                 Dim b As String
                 ' The level line looks like "level: 85". The part after ":" converts to 85.
-                b = CInt(Split(RunCMD.SC("adb shell dumpsys battery | findstr level"), ":")(1))
-                Dim batvol0 As String = RunCMD.SC("adb shell dumpsys battery | findstr voltage")
+                b = CInt(Split(runCmd.SC("adb shell dumpsys battery | findstr level"), ":")(1))
+                Dim batvol0 As String = runCmd.SC("adb shell dumpsys battery | findstr voltage")
                 ' When the output also holds a "Max charging voltage:" line, that line comes
                 ' first, so the battery's own value is the third piece. Example: "Max charging
                 ' voltage: 5000000 … voltage: 4350" splits into three parts, and 4350 / 1000 =
@@ -276,10 +276,10 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
                 End If
 
                 ' Temperature is reported in tenths of a degree: 312 becomes 31.2 ℃.
-                Dim bst As String = Split(RunCMD.SC("adb shell dumpsys battery | findstr temp"), "temperature:")(1) / 10
+                Dim bst As String = Split(runCmd.SC("adb shell dumpsys battery | findstr temp"), "temperature:")(1) / 10
                 BatSpec.Text = "电量：" + b + "%   电压：" + batvol1 + "V   温度：" + bst + "℃"
             Catch
-                RunCMD.Msgbox2(Me, "ERROR", "设备已断开！", "确定", False, "取消")
+                runCmd.Msgbox2(Me, "ERROR", "设备已断开！", "确定", False, "取消")
                 End
             End Try
             n = 0
@@ -292,26 +292,26 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     End Sub
 
     Sub GetDeviceData()
-        brandlabel.Text = "品牌：" + RunCMD.SC("adb shell getprop ro.product.brand")
-        modelLabel.Text = "型号：" + RunCMD.SC("adb shell getprop ro.product.model")
-        sdkLabel.Text = "Android SDK：" + RunCMD.SC("adb shell getprop ro.build.version.sdk")
-        odmLabel.Text = "代号：" + RunCMD.SC("adb shell getprop ro.product.odm.name")
-        androidLabel.Text = "Android OS：" + RunCMD.SC("adb shell getprop ro.build.version.release")
-        buildLabel.Text = "编译版本：" + Replace(RunCMD.SC("adb shell getprop ro.odm.build.version.incremental"), vbCrLf, " ")
+        brandlabel.Text = "品牌：" + runCmd.SC("adb shell getprop ro.product.brand")
+        modelLabel.Text = "型号：" + runCmd.SC("adb shell getprop ro.product.model")
+        sdkLabel.Text = "Android SDK：" + runCmd.SC("adb shell getprop ro.build.version.sdk")
+        odmLabel.Text = "代号：" + runCmd.SC("adb shell getprop ro.product.odm.name")
+        androidLabel.Text = "Android OS：" + runCmd.SC("adb shell getprop ro.build.version.release")
+        buildLabel.Text = "编译版本：" + Replace(runCmd.SC("adb shell getprop ro.odm.build.version.incremental"), vbCrLf, " ")
         Try
             ' Index 1 exists only if cpuinfo has a "Hardware" line. Otherwise the Catch shows N/A.
-            cpu = Split(RunCMD.SC("adb shell cat /proc/cpuinfo | findstr Hardware"), ":")
+            cpu = Split(runCmd.SC("adb shell cat /proc/cpuinfo | findstr Hardware"), ":")
             socLabel.Text = "平台：" + cpu(1)
         Catch
             socLabel.Text = "平台：N/A"
         End Try
-        archLabel.Text = "CPU架构：" + Replace(RunCMD.SC("adb shell getprop ro.product.cpu.abi"), vbCrLf, "")
+        archLabel.Text = "CPU架构：" + Replace(runCmd.SC("adb shell getprop ro.product.cpu.abi"), vbCrLf, "")
         Try
-            cpu = Split(RunCMD.SC("adb shell dumpsys battery | findstr level"), ":")
+            cpu = Split(runCmd.SC("adb shell dumpsys battery | findstr level"), ":")
             Dim b As String
             b = CInt(cpu(1))
 
-            Dim batvol0 As String = RunCMD.SC("adb shell dumpsys battery | findstr voltage")
+            Dim batvol0 As String = runCmd.SC("adb shell dumpsys battery | findstr voltage")
             Dim batvol() As String = Split(batvol0, "voltage: ")
             Dim batvol1 As String
             If batvol0.Contains("Max charging voltage:") = True Then
@@ -320,7 +320,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
                 batvol1 = Replace(batvol(1), "voltage:", "") / 1000
             End If
 
-            cpu = Split(RunCMD.SC("adb shell dumpsys battery | findstr temp"), "temperature:")
+            cpu = Split(runCmd.SC("adb shell dumpsys battery | findstr temp"), "temperature:")
             Dim bst As String = cpu(1) / 10
             batLabel.Text = "电池信息：" + b + "%  " + batvol1 + "V  " + bst + "℃"
         Catch
@@ -328,22 +328,22 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         End Try
         Try
             ' wm size prints the physical size and, when set, an override. The override wins.
-            If RunCMD.SC("adb shell wm size").Contains("Override size") Then
-                Dim a0() As String = Split(RunCMD.SC("adb shell wm size"), "Override size: ")
+            If runCmd.SC("adb shell wm size").Contains("Override size") Then
+                Dim a0() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
                 resoLabel.Text = "分辨率：" + a0(1)
             Else
-                resoLabel.Text = "分辨率：" + Replace(RunCMD.SC("adb shell wm size"), "Physical size: ", "")
+                resoLabel.Text = "分辨率：" + Replace(runCmd.SC("adb shell wm size"), "Physical size: ", "")
             End If
         Catch
             resoLabel.Text = "分辨率：N/A"
         End Try
         Try
             ' Same rule as the size: an override density takes precedence over the physical one.
-            If RunCMD.SC("adb shell wm density").Contains("Override density") Then
-                Dim a0() As String = Split(RunCMD.SC("adb shell wm density"), "Override density: ")
+            If runCmd.SC("adb shell wm density").Contains("Override density") Then
+                Dim a0() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
                 densLabel.Text = "显示密度：" + a0(1)
             Else
-                densLabel.Text = "显示密度：" + Replace(RunCMD.SC("adb shell wm density"), "Physical density: ", "")
+                densLabel.Text = "显示密度：" + Replace(runCmd.SC("adb shell wm density"), "Physical density: ", "")
             End If
         Catch
             densLabel.Text = "显示密度：N/A"
@@ -352,8 +352,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Try
             ' The first field of /proc/uptime is seconds since boot with a fraction. CInt rounds
             ' "12345.67" to 12346.
-            Dim uptime() As String = Split(RunCMD.SC("adb shell cat /proc/uptime"), " ")
-            startuplabel.Text = "已开机：" + RunCMD.GetTime(CInt(uptime(0)))
+            Dim uptime() As String = Split(runCmd.SC("adb shell cat /proc/uptime"), " ")
+            startuplabel.Text = "已开机：" + runCmd.GetTime(CInt(uptime(0)))
         Catch
             startuplabel.Text = "已开机：N/A"
         End Try
@@ -361,9 +361,9 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         ' The brand hint is checked once. The flag is saved whatever the brand, so the message
         ' appears at most once.
         If My.Settings.miSafeDebug = False Then
-            Dim j As String = RunCMD.SC("adb shell getprop ro.product.brand")
+            Dim j As String = runCmd.SC("adb shell getprop ro.product.brand")
             If j.Contains("Redmi") = True Or j.Contains("Xiaomi") = True Or j.Contains("BlackShark") = True Then
-                RunCMD.Msgbox2(Me, "提示", "检测到你在使用小米手机，还需打开USB调试（安全设置），USB安装，才可使用本软件全部功能！", "知道了", False, "取消")
+                runCmd.Msgbox2(Me, "提示", "检测到你在使用小米手机，还需打开USB调试（安全设置），USB安装，才可使用本软件全部功能！", "知道了", False, "取消")
 
             End If
             My.Settings.miSafeDebug = True
@@ -374,14 +374,14 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
 
     Public Function GetDens() As Integer
         Try
-            If RunCMD.SC("adb shell wm density").Contains("Override density") Then
-                Dim a0() As String = Split(RunCMD.SC("adb shell wm density"), "Override density: ")
+            If runCmd.SC("adb shell wm density").Contains("Override density") Then
+                Dim a0() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
                 ' GetReso runs again here to get the width, so ResoNow is written by this thread
                 ' and by the GetReso thread.
                 DensNow.Text = "显示密度(DPI)：" + a0(1) + vbCrLf + "最小宽度(dp)：" + GetDensDP(a0(1), GetReso()).ToString
                 Return a0(1)
             Else
-                Dim r = Replace(RunCMD.SC("adb shell wm density"), "Physical density: ", "")
+                Dim r = Replace(runCmd.SC("adb shell wm density"), "Physical density: ", "")
                 DensNow.Text = "显示密度(DPI)：" + r + vbCrLf + "最小宽度(dp)：" + GetDensDP(r, GetReso()).ToString
                 Return r
             End If
@@ -391,15 +391,15 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     End Function
     Public Function GetReso() As Integer
         Try
-            If RunCMD.SC("adb shell wm size").Contains("Override size") Then
-                Dim a0() As String = Split(RunCMD.SC("adb shell wm size"), "Override size: ")
+            If runCmd.SC("adb shell wm size").Contains("Override size") Then
+                Dim a0() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
                 ' "1080x2400" splits into "1080" and "2400". Only the width is returned, and 0 if
                 ' anything throws.
                 Dim ReAll() As String = Split(a0(1), "x")
                 ResoNow.Text = "分辨率：" + a0(1)
                 Return ReAll(0)
             Else
-                Dim r = Replace(RunCMD.SC("adb shell wm size"), "Physical size: ", "")
+                Dim r = Replace(runCmd.SC("adb shell wm size"), "Physical size: ", "")
                 Dim ReAll() As String = Split(r, "x")
                 ResoNow.Text = "分辨率：" + r
                 Return ReAll(0)
@@ -423,11 +423,11 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     End Function
 
     Private Sub MaterialButton2_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
-        RunCMD.SC("adb shell pm enable " + pkg.Text)
-        RunCMD.SnackBar(Me, "已启用 " + pkg.Text, 3000)
+        runCmd.SC("adb shell pm enable " + pkg.Text)
+        runCmd.SnackBar(Me, "已启用 " + pkg.Text, 3000)
         ' Appends to log.txt in the current directory, after the enable command has already been
         ' sent.
-        IO.File.AppendAllText("log.txt", RunCMD.WriteLog("启用      ", pkg.Text))
+        IO.File.AppendAllText("log.txt", runCmd.WriteLog("启用      ", pkg.Text))
     End Sub
     Private Sub InsPkg_Click(sender As Object, e As EventArgs) Handles InsPkg.Click
 
@@ -444,25 +444,25 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             If My.Settings.allowDowngrade = True Then
                 ' -r replaces the installed app and keeps its data, and -d permits a lower version
                 ' code. The path is quoted so spaces survive.
-                Dim okk As String = RunCMD.SC("adb install -r -d """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
+                Dim okk As String = runCmd.SC("adb install -r -d """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
                 ' Only output containing "Success" counts as installed.
                 If okk.Contains("Success") = True Then
-                    RunCMD.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
+                    runCmd.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
                     InsPkg.Text = "安装软件"
 
                 Else
-                    RunCMD.Msgbox2(Me, "ERROR", Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装失败！请检查软件签名与版本号", "确定", False, "取消")
+                    runCmd.Msgbox2(Me, "ERROR", Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装失败！请检查软件签名与版本号", "确定", False, "取消")
                     InsPkg.Text = "安装软件"
 
                 End If
             Else
-                Dim okk As String = RunCMD.SC("adb install """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
+                Dim okk As String = runCmd.SC("adb install """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
                 If okk.Contains("Success") = True Then
-                    RunCMD.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
+                    runCmd.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
                     InsPkg.Text = "安装软件"
 
                 Else
-                    RunCMD.Msgbox2(Me, "ERROR", Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装失败！请检查软件签名与版本号", "确定", False, "取消")
+                    runCmd.Msgbox2(Me, "ERROR", Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装失败！请检查软件签名与版本号", "确定", False, "取消")
                     InsPkg.Text = "安装软件"
 
                 End If

@@ -3,7 +3,7 @@ Imports System.Text
 ''' <summary>
 ''' Runs the phone's commands through the command interpreter and shows the program's messages.
 ''' </summary>
-Module RunCMD
+Module runCmd
 
     ''' <summary>
     ''' Runs the line as "cmd /c", so pipes into findstr work, and returns its standard output as

@@ -135,7 +135,7 @@ Public MustInherit Class ProgramTest
     End Function
 
     Protected Shared Function Adb(line As String) As String
-        Return 搞机工具箱.RunCMD.SC(line).Trim()
+        Return 搞机工具箱.runCmd.SC(line).Trim()
     End Function
 
     ''' <summary>
