@@ -132,7 +132,7 @@ Partial Public Class Main
     ''' This toggles the same 18 switches that EnableAll and DisableAll read. A switch added there
     ''' must be added to both branches here.
     ''' </summary>
-    Private Sub MaterialSwitch2_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
+    Private Sub ChooseAll_CheckedChanged(sender As Object, e As EventArgs) Handles ChooseAll.CheckedChanged
         If ChooseAll.Checked = True Then
             gsf.Checked = True
             yy.Checked = True
@@ -173,7 +173,7 @@ Partial Public Class Main
             one.Checked = False
         End If
     End Sub
-    Private Sub MaterialButton10_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
+    Private Sub EnableAll_Click(sender As Object, e As EventArgs) Handles EnableAll.Click
         If bk.Checked Then runCmd.SC("adb shell pm enable com.google.android.apps.podcasts")
         If one.Checked Then runCmd.SC("adb shell pm enable com.google.android.apps.subscriptions.red")
         If gb.Checked Then runCmd.SC("adb shell pm enable com.google.android.inputmethod.latin")
@@ -219,7 +219,7 @@ Partial Public Class Main
         If yy.Checked Then runCmd.SC("adb shell pm disable-user com.google.android.music")
         runCmd.SnackBar(Me, "已禁用所选项", 3000)
     End Sub
-    Private Sub MaterialButton4_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
+    Private Sub ChangeDens_Click(sender As Object, e As EventArgs) Handles ChangeDens.Click
         ' A DPI value is sent as is. Any other type is converted by GetDensDPI using the
         ' resolution from GetReso, and text that is no number is refused.
         If DensType.SelectedItem.ToString = "DPI" Then

@@ -88,7 +88,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     ''' <summary>
     ''' Runs on every activation and forces the size back to 960×580.
     ''' </summary>
-    Private Sub Main_Load2(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub Main_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         Me.Height = 580
         Me.Width = 960
@@ -97,7 +97,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     Dim st As Stopwatch
     Dim colorNum As Integer = 0
 
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
+    Private Sub MaterialTabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MaterialTabControl1.SelectedIndexChanged
 
         Select Case MaterialTabControl1.SelectedIndex
             Case 0
@@ -422,7 +422,7 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Return (ResoX * 160) / CInt(dp)
     End Function
 
-    Private Sub MaterialButton2_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
+    Private Sub EnablePkg_Click(sender As Object, e As EventArgs) Handles EnablePkg.Click
         runCmd.SC("adb shell pm enable " + pkg.Text)
         runCmd.SnackBar(Me, "已启用 " + pkg.Text, 3000)
         ' Appends to log.txt in the current directory, after the enable command has already been

@@ -6,7 +6,7 @@ Imports System.Drawing
 Partial Public Class Main
     Inherits MaterialForm
 
-    Private Sub MaterialButton2_Click_1(sender As Object, e As EventArgs) Handles SwitchTheme.Click
+    Private Sub SwitchTheme_Click(sender As Object, e As EventArgs) Handles SwitchTheme.Click
         ' colorNum steps through themes 1 to 5. It is reset to 0 after 5, so the next click
         ' returns to theme 1.
         colorNum += 1
@@ -106,13 +106,13 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub SysFontSlider_Scroll(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
+    Private Sub SysFontSlider_MouseMove(sender As Object, e As EventArgs) Handles SysFontSlider.MouseMove
         ' MouseMove only previews the value. Nothing is sent until MouseUp. A slider value of 25
         ' gives 1.0x, and 50 gives 2.0x.
         FontSetInfo.Text = "设定倍数：" & SysFontSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub SysFontSlider_Click2(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
+    Private Sub SysFontSlider_MouseUp(sender As Object, e As EventArgs) Handles SysFontSlider.MouseUp
         ' One settings command per release, not one per mouse move while dragging.
         runCmd.SC("adb shell settings put system font_scale " & SysFontSlider.Value * 0.04)
         FontInfo.Text = "当前倍数：" & SysFontSlider.Value * 0.04 & "x"
@@ -123,40 +123,40 @@ Partial Public Class Main
     ''' <summary>
     ''' Preview only; the window animation scale is sent on MouseUp.
     ''' </summary>
-    Private Sub WinAnmiSlider_Click(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
+    Private Sub WinAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseMove
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub DuraAnmiSlider_Click(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
+    Private Sub DuraAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseMove
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
     End Sub
 
-    Private Sub ProgAnmiSlider_Click(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
+    Private Sub ProgAnmiSlider_MouseMove(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseMove
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
     End Sub
 
     ''' <summary>
     ''' A value of 25 sends 1.0, the normal animation speed.
     ''' </summary>
-    Private Sub WinAnmiSlider_Click2(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
+    Private Sub WinAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles WinAnmiSlider.MouseUp
         runCmd.SC("adb shell settings put global window_animation_scale " & WinAnmiSlider.Value * 0.04)
         AniSpeedW.Text = "窗口：" & WinAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "窗口动画倍数：" & WinAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub DuraAnmiSlider_Click2(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
+    Private Sub DuraAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles DuraAnmiSlider.MouseUp
         runCmd.SC("adb shell settings put global transition_animation_scale " & DuraAnmiSlider.Value * 0.04)
         AniSpeedD.Text = "过渡：" & DuraAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "过渡动画倍数：" & DuraAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub ProgAnmiSlider_Click2(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
+    Private Sub ProgAnmiSlider_MouseUp(sender As Object, e As EventArgs) Handles ProgAnmiSlider.MouseUp
         runCmd.SC("adb shell settings put global animator_duration_scale " & ProgAnmiSlider.Value * 0.04)
         AniSpeedP.Text = "程序：" & ProgAnmiSlider.Value * 0.04 & "x"
         runCmd.SnackBar(Me, "程序动画倍数：" & ProgAnmiSlider.Value * 0.04 & "x", 2000)
     End Sub
 
-    Private Sub MaterialButton4_Click_1(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
+    Private Sub AutoLockScreen_Click(sender As Object, e As EventArgs) Handles AutoLockScreen.Click
         ' Text that is no number is refused before the confirmation.
         If Not IsNumeric(LockScrDura.Text) Then
             runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
@@ -365,7 +365,7 @@ Partial Public Class Main
             runCmd.SnackBar(Me, "已恢复真实电池信息", 3000)
         End If
     End Sub
-    Private Sub MaterialSwitch1_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
+    Private Sub AllowDg_CheckedChanged(sender As Object, e As EventArgs) Handles AllowDg.CheckedChanged
         If AllowDg.Checked = True Then
             My.Settings.allowDowngrade = True
         Else
@@ -374,7 +374,7 @@ Partial Public Class Main
         My.Settings.Save()
     End Sub
 
-    Private Sub MaterialButton6_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
+    Private Sub SavaPath_Click(sender As Object, e As EventArgs) Handles SavaPath.Click
         My.Settings.pushFilePath = RePathOnPhone.Text
         My.Settings.Save()
     End Sub
@@ -388,7 +388,7 @@ Partial Public Class Main
     Private Sub TabPage1_Click(sender As Object, e As EventArgs) Handles TabPage1.Click
     End Sub
 
-    Private Sub commandText_Click(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
+    Private Sub commandText_KeyDown(Sender As Object, e As KeyEventArgs) Handles commandText.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' The output is cleared before this command's echo and result are written, so only the
             ' latest exchange stays.
@@ -448,7 +448,7 @@ Partial Public Class Main
         My.Settings.Save()
     End Sub
 
-    Private Sub MaterialButton6_Click_1(sender As Object, e As EventArgs) Handles MaterialButton6.Click
+    Private Sub MaterialButton6_Click(sender As Object, e As EventArgs) Handles MaterialButton6.Click
         JumpWeb("https://space.bilibili.com/000000000")
     End Sub
 
@@ -506,7 +506,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub MaterialButton11_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
+    Private Sub LogInfo_Click(sender As Object, e As EventArgs) Handles LogInfo.Click
         ' cmd opens log.txt with its associated program, resolved against the current working
         ' directory.
         Shell("cmd /c log.txt")
@@ -538,7 +538,7 @@ Partial Public Class Main
         End Select
     End Sub
 
-    Private Sub MaterialComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SampleBat.SelectedIndexChanged
+    Private Sub SampleBat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SampleBat.SelectedIndexChanged
 
     End Sub
 

@@ -1,9 +1,9 @@
 Public Class newScriptFile2Gen
-    Private Sub NewScript_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub newScriptFile2Gen_Load(sender As Object, e As EventArgs) Handles Me.Load
         TextBox3.Text = Now()
     End Sub
 
-    Private Sub ChangeBatPer_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
+    Private Sub CreateNew_Click(sender As Object, e As EventArgs) Handles CreateNew.Click
         ' WriteAllText saves UTF-8, so chcp 65001 comes first for the Chinese echo lines to show
         ' correctly. The echoed texts have ^ before & | < > ^, so cmd prints them and runs no part.
         Dim esc = Function(text As String) System.Text.RegularExpressions.Regex.Replace(text, "[&|<>^]", "^$0")
