@@ -113,20 +113,20 @@ Partial Public Class Main
     Private Sub InfoApk_Click(sender As Object, e As EventArgs) Handles InfoApk.Click '信息
         LongMsgBox.Show()
         ' The output is split at "signatures=" and only the text before it is used.
-        Dim aa = Split(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "version" & Chr(34)), "signatures=")
+        Dim versionParts = Split(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "version" & Chr(34)), "signatures=")
         ' The first three characters are dropped before splitting. The indexing below expects at
         ' least four space-separated fields and two lines; fewer (no such package) is reported.
-        Dim bb = Split(Mid(aa(0), 4), " ")
-        Dim bigcc = Split(Mid(aa(0), 4), vbCrLf)
-        If UBound(bb) < 3 OrElse UBound(bigcc) < 1 Then
+        Dim fields = Split(Mid(versionParts(0), 4), " ")
+        Dim lines = Split(Mid(versionParts(0), 4), vbCrLf)
+        If UBound(fields) < 3 OrElse UBound(lines) < 1 Then
             LongMsgBox.Close()
             runCmd.Msgbox2(Me, "ERROR", pkg.Text & " 不存在！", "确定", False, "取消")
             Exit Sub
         End If
-        Dim cc = Replace(Replace(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "primaryCpuAbi" & Chr(34)), " ", ""), vbCrLf, "")
-        ' cc is appended to bb(3) with no line break between them.
-        Dim bigBox = Replace(bigcc(1), " ", "") & vbCrLf & bb(1) & vbCrLf & bb(2) & vbCrLf & bb(3) & cc
-        LongMsgBox.LoadData.Text = bigBox
+        Dim abi = Replace(Replace(runCmd.SC("adb shell dumpsys package " & pkg.Text & " | findstr " & Chr(34) & "primaryCpuAbi" & Chr(34)), " ", ""), vbCrLf, "")
+        ' abi is appended to fields(3) with no line break between them.
+        Dim info = Replace(lines(1), " ", "") & vbCrLf & fields(1) & vbCrLf & fields(2) & vbCrLf & fields(3) & abi
+        LongMsgBox.LoadData.Text = info
     End Sub '应用信息查询部分
     ''' <summary>
     ''' This toggles the same 18 switches that EnableAll and DisableAll read. A switch added there
@@ -228,12 +228,12 @@ Partial Public Class Main
             runCmd.Msgbox2(Me, "ERROR", "请输入数字！", "确定", False, "取消")
             Exit Sub
         Else
-            runCmd.SC("adb shell wm density " & GetDensDPI(DensNum.Text.ToString, GetReso()))
+            runCmd.SC("adb shell wm density " & GetDensDPI(DensNum.Text, GetReso()))
         End If
         runCmd.SnackBar(Me, "修改完成！", 3000)
         ' The density readback runs on its own thread, so the click returns before it finishes.
-        Dim abc As New Thread(Sub() GetDens()) '更新密度信息
-        abc.Start()
+        Dim densThread As New Thread(Sub() GetDens()) '更新密度信息
+        densThread.Start()
     End Sub
     Private Sub ChangeReso_Click(sender As Object, e As EventArgs) Handles ChangeReso.Click
         ' wm size expects width and height joined by "x", for example 1080x2400.
@@ -252,19 +252,19 @@ Partial Public Class Main
         DensNum.Hint = DensType.SelectedItem.ToString
     End Sub
     Private Sub HideStaIco_Click(sender As Object, e As EventArgs) Handles HideStaIco.Click '状态栏图标
-        Dim aa, ab, ac, ad, ae, af, ag, ah, ai, aj, ak, al As String
-        If CheckButtonZEN.Checked Then aa = "volume," Else aa = ""
-        If CheckButtonBAT.Checked Then ab = "battery," Else ab = ""
-        If nfc.Checked Then ac = "nfc," Else ac = ""
-        If CheckButtonear.Checked Then ad = "headset," Else ad = ""
-        If CheckButtoncast.Checked Then ae = "cast," Else ae = ""
-        If CheckButtonMOBILE.Checked Then af = "mobile," Else af = ""
-        If CheckButtontime.Checked Then ag = "clock," Else ag = ""
-        If CheckButtonWLAN.Checked Then ah = "wifi," Else ah = ""
-        If CheckButtonALARM.Checked Then ai = "alarm_clock," Else ai = ""
-        If CheckButtonAIR.Checked Then aj = "airplane," Else aj = ""
-        If CheckButtonBT.Checked Then ak = "bluetooth," Else ak = ""
-        If CheckButtonLOC.Checked Then al = "location," Else al = ""
+        Dim volumeIcon, batteryIcon, nfcIcon, headsetIcon, castIcon, mobileIcon, clockIcon, wifiIcon, alarmIcon, airplaneIcon, bluetoothIcon, locationIcon As String
+        If CheckButtonZEN.Checked Then volumeIcon = "volume," Else volumeIcon = ""
+        If CheckButtonBAT.Checked Then batteryIcon = "battery," Else batteryIcon = ""
+        If nfc.Checked Then nfcIcon = "nfc," Else nfcIcon = ""
+        If CheckButtonear.Checked Then headsetIcon = "headset," Else headsetIcon = ""
+        If CheckButtoncast.Checked Then castIcon = "cast," Else castIcon = ""
+        If CheckButtonMOBILE.Checked Then mobileIcon = "mobile," Else mobileIcon = ""
+        If CheckButtontime.Checked Then clockIcon = "clock," Else clockIcon = ""
+        If CheckButtonWLAN.Checked Then wifiIcon = "wifi," Else wifiIcon = ""
+        If CheckButtonALARM.Checked Then alarmIcon = "alarm_clock," Else alarmIcon = ""
+        If CheckButtonAIR.Checked Then airplaneIcon = "airplane," Else airplaneIcon = ""
+        If CheckButtonBT.Checked Then bluetoothIcon = "bluetooth," Else bluetoothIcon = ""
+        If CheckButtonLOC.Checked Then locationIcon = "location," Else locationIcon = ""
         ' A value of 1 shows seconds on the status-bar clock, and 0 hides them.
         If CheckBox1.Checked Then
             runCmd.SC("adb shell settings put secure clock_seconds 1")
@@ -274,7 +274,7 @@ Partial Public Class Main
         ' This replaces the whole icon_blacklist value, so any icon left unchecked becomes visible
         ' again. The rotate and ime icons are always hidden. Each piece ends with a comma, so the
         ' list can end with one.
-        runCmd.SC("adb shell settings put secure icon_blacklist rotate,ime," & aa & ab & ag & af & ah & ai & ac & ad & aj & ak & al & ae)
+        runCmd.SC("adb shell settings put secure icon_blacklist rotate,ime," & volumeIcon & batteryIcon & clockIcon & mobileIcon & wifiIcon & alarmIcon & nfcIcon & headsetIcon & airplaneIcon & bluetoothIcon & locationIcon & castIcon)
         runCmd.SnackBar(Me, "完成", 3000)
     End Sub '状态栏图标设置完成
     Private Sub IconMargin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IconMargin.SelectedIndexChanged

@@ -226,7 +226,6 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         End Try
     End Sub
     Public Sub ReadAct()
-        Dim n As Integer = 0
         Do
             Threading.Thread.Sleep(1000)
             pkg2.Text = runCmd.GetPkg(True)
@@ -234,29 +233,23 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             If AutoFillPkg.Checked = True Then
                 pkg.Text = pkg2.Text
             End If
-            n = 0
             If MaterialTabControl1.SelectedIndex <> 1 Then
                 Exit Do
             End If
-            n = n + 1
-        Loop While n <= 1
+        Loop
     End Sub
     Public Sub GetBatInfo()
-        Dim n As Integer = 0
         Do
             BatReadInfo.Text = runCmd.SC("adb shell dumpsys battery")
-            n = 0
             If MaterialTabControl1.SelectedIndex <> 4 Then
                 Exit Do
             End If
             Thread.Sleep(2000)
-            n = n + 1
-        Loop While n <= 1
+        Loop
 
     End Sub
 
     Sub GetBatSpecInfo()
-        Dim n As Integer = 0
         Do
             Try
                 Dim b As String
@@ -282,12 +275,10 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
                 runCmd.Msgbox2(Me, "ERROR", "设备已断开！", "确定", False, "取消")
                 End
             End Try
-            n = 0
             If MaterialTabControl1.SelectedIndex <> 4 Then
                 Exit Do
             End If
-            n = n + 1
-        Loop While n <= 1
+        Loop
         Thread.Sleep(2000)
     End Sub
 
@@ -329,8 +320,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Try
             ' wm size prints the physical size and, when set, an override. The override wins.
             If runCmd.SC("adb shell wm size").Contains("Override size") Then
-                Dim a0() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
-                resoLabel.Text = "分辨率：" + a0(1)
+                Dim parts() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
+                resoLabel.Text = "分辨率：" + parts(1)
             Else
                 resoLabel.Text = "分辨率：" + Replace(runCmd.SC("adb shell wm size"), "Physical size: ", "")
             End If
@@ -340,8 +331,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         Try
             ' Same rule as the size: an override density takes precedence over the physical one.
             If runCmd.SC("adb shell wm density").Contains("Override density") Then
-                Dim a0() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
-                densLabel.Text = "显示密度：" + a0(1)
+                Dim parts() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
+                densLabel.Text = "显示密度：" + parts(1)
             Else
                 densLabel.Text = "显示密度：" + Replace(runCmd.SC("adb shell wm density"), "Physical density: ", "")
             End If
@@ -361,8 +352,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
         ' The brand hint is checked once. The flag is saved whatever the brand, so the message
         ' appears at most once.
         If My.Settings.miSafeDebug = False Then
-            Dim j As String = runCmd.SC("adb shell getprop ro.product.brand")
-            If j.Contains("Redmi") = True Or j.Contains("Xiaomi") = True Or j.Contains("BlackShark") = True Then
+            Dim brand As String = runCmd.SC("adb shell getprop ro.product.brand")
+            If brand.Contains("Redmi") = True Or brand.Contains("Xiaomi") = True Or brand.Contains("BlackShark") = True Then
                 runCmd.Msgbox2(Me, "提示", "检测到你在使用小米手机，还需打开USB调试（安全设置），USB安装，才可使用本软件全部功能！", "知道了", False, "取消")
 
             End If
@@ -375,11 +366,11 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     Public Function GetDens() As Integer
         Try
             If runCmd.SC("adb shell wm density").Contains("Override density") Then
-                Dim a0() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
+                Dim parts() As String = Split(runCmd.SC("adb shell wm density"), "Override density: ")
                 ' GetReso runs again here to get the width, so ResoNow is written by this thread
                 ' and by the GetReso thread.
-                DensNow.Text = "显示密度(DPI)：" + a0(1) + vbCrLf + "最小宽度(dp)：" + GetDensDP(a0(1), GetReso()).ToString
-                Return a0(1)
+                DensNow.Text = "显示密度(DPI)：" + parts(1) + vbCrLf + "最小宽度(dp)：" + GetDensDP(parts(1), GetReso()).ToString
+                Return parts(1)
             Else
                 Dim r = Replace(runCmd.SC("adb shell wm density"), "Physical density: ", "")
                 DensNow.Text = "显示密度(DPI)：" + r + vbCrLf + "最小宽度(dp)：" + GetDensDP(r, GetReso()).ToString
@@ -392,17 +383,17 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
     Public Function GetReso() As Integer
         Try
             If runCmd.SC("adb shell wm size").Contains("Override size") Then
-                Dim a0() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
+                Dim parts() As String = Split(runCmd.SC("adb shell wm size"), "Override size: ")
                 ' "1080x2400" splits into "1080" and "2400". Only the width is returned, and 0 if
                 ' anything throws.
-                Dim ReAll() As String = Split(a0(1), "x")
-                ResoNow.Text = "分辨率：" + a0(1)
-                Return ReAll(0)
+                Dim widthHeight() As String = Split(parts(1), "x")
+                ResoNow.Text = "分辨率：" + parts(1)
+                Return widthHeight(0)
             Else
                 Dim r = Replace(runCmd.SC("adb shell wm size"), "Physical size: ", "")
-                Dim ReAll() As String = Split(r, "x")
+                Dim widthHeight() As String = Split(r, "x")
                 ResoNow.Text = "分辨率：" + r
-                Return ReAll(0)
+                Return widthHeight(0)
             End If
         Catch
             ResoNow.Text = "分辨率：N/A"
@@ -444,9 +435,9 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
             If My.Settings.allowDowngrade = True Then
                 ' -r replaces the installed app and keeps its data, and -d permits a lower version
                 ' code. The path is quoted so spaces survive.
-                Dim okk As String = runCmd.SC("adb install -r -d """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
+                Dim result As String = runCmd.SC("adb install -r -d """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
                 ' Only output containing "Success" counts as installed.
-                If okk.Contains("Success") = True Then
+                If result.Contains("Success") = True Then
                     runCmd.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
                     InsPkg.Text = "安装软件"
 
@@ -456,8 +447,8 @@ Partial Public Class Main : Inherits MaterialSkin.Controls.MaterialForm
 
                 End If
             Else
-                Dim okk As String = runCmd.SC("adb install """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
-                If okk.Contains("Success") = True Then
+                Dim result As String = runCmd.SC("adb install """ & Path.GetFullPath(OpenFileDialog1.FileName) & """")
+                If result.Contains("Success") = True Then
                     runCmd.SnackBar(Me, Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName) & " 安装完成！", 3000)
                     InsPkg.Text = "安装软件"
 
